@@ -195,6 +195,25 @@ End Class
  System.Diagnostics.DebuggerStepThroughAttribute(), _
  System.ComponentModel.DesignerCategoryAttribute("code"), _
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v02_05_00")> _
+Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAmb
+
+    Private codAmbField As String
+
+    Public Property codAmb() As String
+        Get
+            Return Me.codAmbField
+        End Get
+        Set
+            Me.codAmbField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v02_05_00")> _
 Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAtiv
 
     Private dscAtivDesField As String
@@ -221,6 +240,25 @@ Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAtiv
         End Get
         Set
             Me.ativPericInsalField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v02_05_00")> _
+Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAtivAtivPericInsal
+
+    Private codAtivField As String
+
+    Public Property codAtiv() As String
+        Get
+            Return Me.codAtivField
+        End Get
+        Set
+            Me.codAtivField = value
         End Set
     End Property
 End Class
@@ -400,6 +438,36 @@ Public Class eSocialEvtExpRiscoInfoExpRiscoFatRisco
         End Get
         Set
             Me.epcEpiField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v02_05_00")> _
+Public Class eSocialEvtExpRiscoInfoExpRiscoObs
+
+    Private metErgField As String
+
+    Private obsComplField As String
+
+    Public Property metErg() As String
+        Get
+            Return Me.metErgField
+        End Get
+        Set
+            Me.metErgField = value
+        End Set
+    End Property
+
+    Public Property obsCompl() As String
+        Get
+            Return Me.obsComplField
+        End Get
+        Set
+            Me.obsComplField = value
         End Set
     End Property
 End Class

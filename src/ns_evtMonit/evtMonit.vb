@@ -372,6 +372,39 @@ End Class
 
 <System.SerializableAttribute(), _
  System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtMonit/v02_05_00")> _
+Public Enum eSocialEvtMonitExMedOcupAsoMedicoUfCRM
+    AC
+    AL
+    AM
+    AP
+    BA
+    CE
+    DF
+    ES
+    GO
+    MA
+    MG
+    MS
+    MT
+    PA
+    PB
+    PE
+    PI
+    PR
+    RJ
+    RN
+    RO
+    RR
+    RS
+    SC
+    SE
+    SP
+    [TO]
+End Enum
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
  System.Diagnostics.DebuggerStepThroughAttribute(), _
  System.ComponentModel.DesignerCategoryAttribute("code"), _
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtMonit/v02_05_00")> _
@@ -424,5 +457,38 @@ Public Class eSocialEvtMonitExMedOcupRespMonit
         End Set
     End Property
 End Class
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtMonit/v02_05_00")> _
+Public Enum eSocialEvtMonitExMedOcupRespMonitUfCRM
+    AC
+    AL
+    AM
+    AP
+    BA
+    CE
+    DF
+    ES
+    GO
+    MA
+    MG
+    MS
+    MT
+    PA
+    PB
+    PE
+    PI
+    PR
+    RJ
+    RN
+    RO
+    RR
+    RS
+    SC
+    SE
+    SP
+    [TO]
+End Enum
 
 End Namespace

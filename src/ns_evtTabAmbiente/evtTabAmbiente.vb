@@ -153,4 +153,53 @@ Public Class eSocialEvtTabAmbienteInfoAmbienteAlteracao
     End Property
 End Class
 
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTabAmbiente/v02_05_00")> _
+Public Class eSocialEvtTabAmbienteInfoAmbienteInclusao
+
+    Private ideAmbienteField As TIdeAmbiente
+
+    Private dadosAmbienteField As TDadosAmbiente
+
+    Public Property ideAmbiente() As TIdeAmbiente
+        Get
+            Return Me.ideAmbienteField
+        End Get
+        Set
+            Me.ideAmbienteField = value
+        End Set
+    End Property
+
+    Public Property dadosAmbiente() As TDadosAmbiente
+        Get
+            Return Me.dadosAmbienteField
+        End Get
+        Set
+            Me.dadosAmbienteField = value
+        End Set
+    End Property
+End Class
+
+<System.SerializableAttribute(), _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code"), _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTabAmbiente/v02_05_00")> _
+Public Class eSocialEvtTabAmbienteInfoAmbienteExclusao
+
+    Private ideAmbienteField As TIdeAmbiente
+
+    Public Property ideAmbiente() As TIdeAmbiente
+        Get
+            Return Me.ideAmbienteField
+        End Get
+        Set
+            Me.ideAmbienteField = value
+        End Set
+    End Property
+End Class
+
 End Namespace

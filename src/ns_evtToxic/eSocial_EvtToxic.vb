@@ -219,4 +219,93 @@ Namespace ns_evtToxic
 
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),
+     System.SerializableAttribute(),
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True,
+                                               [Namespace]:="http://www.esocial.gov.br/schema/evt/evtToxic/v02_05_00")>
+    Public Enum eSocialEvtToxicToxicologicoUfCRM
+
+        '''<remarks/>
+        AC
+
+        '''<remarks/>
+        AL
+
+        '''<remarks/>
+        AM
+
+        '''<remarks/>
+        AP
+
+        '''<remarks/>
+        BA
+
+        '''<remarks/>
+        CE
+
+        '''<remarks/>
+        DF
+
+        '''<remarks/>
+        ES
+
+        '''<remarks/>
+        GO
+
+        '''<remarks/>
+        MA
+
+        '''<remarks/>
+        MG
+
+        '''<remarks/>
+        MS
+
+        '''<remarks/>
+        MT
+
+        '''<remarks/>
+        PA
+
+        '''<remarks/>
+        PB
+
+        '''<remarks/>
+        PE
+
+        '''<remarks/>
+        PI
+
+        '''<remarks/>
+        PR
+
+        '''<remarks/>
+        RJ
+
+        '''<remarks/>
+        RN
+
+        '''<remarks/>
+        RO
+
+        '''<remarks/>
+        RR
+
+        '''<remarks/>
+        RS
+
+        '''<remarks/>
+        SC
+
+        '''<remarks/>
+        SE
+
+        '''<remarks/>
+        SP
+
+        '''<remarks/>
+        [TO]
+
+    End Enum
+
 End Namespace
